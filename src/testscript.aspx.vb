@@ -459,6 +459,7 @@ Public Class admin_powershellscripts_validation_testscript
             TextAreaLabel = Sctring2.Substring(Sctring3).Replace("-", "").Replace(" ", "")
         End If
 
+        If TextAreaLabel = "" Then Return ""
         Dim returnStr As String = System.Web.HttpUtility.HtmlEncode(TextAreaLabel & ":")
         Return returnStr
     End Function
