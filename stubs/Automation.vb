@@ -73,6 +73,8 @@ Namespace System.Management.Automation.Runspaces
                 info.RedirectStandardError = True
                 info.StandardOutputEncoding = Text.Encoding.UTF8
                 info.StandardErrorEncoding = Text.Encoding.UTF8
+                ' Without a terminal type pwsh writes its console mode codes into the output.
+                info.EnvironmentVariables("TERM") = "dumb"
                 Using pwsh As Process = Process.Start(info)
                     pwsh.StandardInput.WriteLine("try { " & line & " } catch { [Console]::Error.Write($_.Exception.Message); exit 1 }")
                     pwsh.StandardInput.Close()

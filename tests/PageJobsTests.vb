@@ -1,0 +1,61 @@
+' The page's jobs through the running host, as a user's browser drives them.
+Public Class PageJobsTests
+    Implements IClassFixture(Of Site)
+
+    Private ReadOnly Site As Site
+
+    Public Sub New(ByVal Site As Site)
+        Me.Site = Site
+        Site.Execute("INSERT OR REPLACE INTO ValidationScripts (ScriptID, ScriptName, Script, Inbuilt) VALUES " &
+                     "(1, 'Check Title', 'function Test-Title { param($Title, $ServerName) ""$Title on $ServerName"" }" & vbLf & "Test-Title -Title ''[Title]'' -ServerName ''[GenericField2]''', 0), " &
+                     "(2, 'Built In', 'Write-Output ''[HostName]''', 1), (3, 'To Save', 'Write-Output 1', 0);")
+    End Sub
+
+    Private Function Open(ByVal ScriptID As Integer) As String
+        Return Site.Open(ScriptID).Content.ReadAsStringAsync().Result
+    End Function
+
+    <Fact>
+    Public Sub OpenShowsOnlyTheFieldsTheScriptUses()
+        Dim Page As String = Open(1)
+        Assert.Equal("Check Title", Site.Text(Page, "ScriptName"))
+        Assert.StartsWith("function Test-Title", Site.Text(Page, "editor"))
+        Dim Divs = Regex.Matches(Page, "id=""(\w+Div)""").Cast(Of Match)().Select(Function(Found) Found.Groups(1).Value)
+        Assert.Equal({"TitleDiv", "GenericField2Div", "OutputDiv", "ResultsDiv"}, Divs)
+        Assert.Equal("ServerName:", Site.Text(Page, "GenericField2Label"))
+        Assert.Matches("rows=""5"" name=""Hosts""", Page)
+    End Sub
+
+    <Fact>
+    Public Sub UnknownScriptRedirectsToRecordNotFound()
+        Assert.Equal("/error/recordnotfound.aspx", Site.Open(99).Headers.Location.OriginalString)
+    End Sub
+
+    <Fact>
+    Public Sub UserWithoutTheRoleRedirectsToNonSecurityAdmin()
+        Site.Execute("DELETE FROM SecurityAdminRoles")
+        Try
+            Assert.Equal("/error/nonsecurityadmin.aspx", Site.Open(1).Headers.Location.OriginalString)
+        Finally
+            Site.Execute("INSERT INTO SecurityAdminRoles (UserName, RoleName) VALUES ('admin', 'PS PowerShell Scripts')")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveIsDisabledForInbuiltScriptsAndRestrictedModifications()
+        Dim Page As String = Open(2)
+        Assert.Equal("You cannot make changes to Inbuilt scripts", Site.Text(Page, "PermissionLabel"))
+        Assert.Contains("<a id=""SaveButton"" class=""aspNetDisabled stLink2_Disabled"">", Page)
+        Assert.Contains("<a id=""SaveButton"" class=""stLink2"" onclick=""CopyScript();"" href=", Open(1))
+        Site.Execute("INSERT INTO RestrictedFeatures (FeatureName) VALUES ('ScriptModifications')")
+        Try
+            Page = Open(1)
+            Assert.Contains("<a id=""SaveButton"" title=""A Restricted Feature setting is preventing access", Page)
+            Assert.Contains("class=""aspNetDisabled stLink2_Disabled"">Save</a>", Page)
+            Assert.Contains("DisableEditor('');Sys.Application", Page)
+        Finally
+            Site.Execute("DELETE FROM RestrictedFeatures")
+        End Try
+    End Sub
+
+End Class
