@@ -33,11 +33,12 @@ Public Class PageJobsTests
 
     <Fact>
     Public Sub UserWithoutTheRoleRedirectsToNonSecurityAdmin()
-        Site.Execute("DELETE FROM SecurityAdminRoles")
+        ' The signed-in user holds another role; another user holds this one.
+        Site.Execute("DELETE FROM SecurityAdminRoles; INSERT INTO SecurityAdminRoles (UserName, RoleName) VALUES ('admin', 'PS Other Role'), ('bob', 'PS PowerShell Scripts')")
         Try
             Assert.Equal("/error/nonsecurityadmin.aspx", Site.Open(1).Headers.Location.OriginalString)
         Finally
-            Site.Execute("INSERT INTO SecurityAdminRoles (UserName, RoleName) VALUES ('admin', 'PS PowerShell Scripts')")
+            Site.Execute("DELETE FROM SecurityAdminRoles; INSERT INTO SecurityAdminRoles (UserName, RoleName) VALUES ('admin', 'PS PowerShell Scripts')")
         End Try
     End Sub
 
@@ -56,6 +57,36 @@ Public Class PageJobsTests
         Finally
             Site.Execute("DELETE FROM RestrictedFeatures")
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub RunExecutesTheScriptOncePerHostWithItsVariablesReplaced()
+        Dim Results As String = Site.Text(Site.PostBack(Open(1), 1, "RunScriptButton", "ScriptName", "Check Title",
+            "HiddenScript", "'[HostName]: [Title] [GenericField2] [OpenTimeout]'", "Hosts", "alpha" & vbCrLf & "beta", "Title", "O'Brien", "GenericField2", "srv"), "Results")
+        Assert.Matches("^Executing for Host 'alpha' at [^\r\n]+\.\s+alpha: O'Brien srv 60000\s+Executing for Host 'beta' at [^\r\n]+\.\s+beta: O'Brien srv 60000\s+$", Results)
+    End Sub
+
+    <Fact>
+    Public Sub RunWithoutHostsOrForActiveDirectoryRunsOnceWithoutHostName()
+        Dim Page As String = Open(1)
+        Assert.Matches("^Executing script at [^\r\n]+\.\s+\[\]\s+$", Site.Text(Site.PostBack(Page, 1, "RunScriptButton", "ScriptName", "Check Title", "HiddenScript", "'[[HostName]]'"), "Results"))
+        Assert.Matches("^Executing for 'Active Directory Account' validation at [^\r\n]+\.\s+\[\]\s+$", Site.Text(Site.PostBack(Page, 1, "RunScriptButton",
+            "ScriptName", "Validate Password for Active Directory Account", "HiddenScript", "'[[HostName]]'", "Hosts", "alpha"), "Results"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveStoresTheNameAndTheEditedScript()
+        Assert.Contains("CloseWindow('Reset Script Successfully Saved');", Site.PostBack(Open(3), 3, "SaveButton", "ScriptName", "Saved Name", "HiddenScript", "Write-Output 'saved'"))
+        Dim Page As String = Open(3)
+        Assert.Equal("Saved Name", Site.Text(Page, "ScriptName"))
+        Assert.Equal("Write-Output 'saved'", Site.Text(Page, "editor"))
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheResults()
+        Dim Page As String = Site.PostBack(Open(1), 1, "RunScriptButton", "ScriptName", "Check Title", "HiddenScript", "'done'")
+        Assert.Contains("done", Site.Text(Page, "Results"))
+        Assert.Equal("Waiting for script to be run...", Site.Text(Site.PostBack(Page, 1, "ClearResultsButton", "ScriptName", "Check Title"), "Results"))
     End Sub
 
 End Class
