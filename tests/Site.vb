@@ -9,8 +9,9 @@ Public Class Site
 
     Public Sub New()
         Dim Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
-        For Each SourceFile As String In Directory.GetFiles(Path.Combine(Root, "src"), "*", SearchOption.AllDirectories)
-            Dim Target As String = Folder & SourceFile.Substring(Path.Combine(Root, "src").Length)
+        Dim Source As String = Path.Combine(Root, "src")
+        For Each SourceFile As String In Directory.GetFiles(Source, "*", SearchOption.AllDirectories)
+            Dim Target As String = Folder & SourceFile.Substring(Source.Length)
             If Not Target.Contains("/obj/") AndAlso Not Target.EndsWith(".db") Then
                 Directory.CreateDirectory(Path.GetDirectoryName(Target))
                 File.Copy(SourceFile, Target)
