@@ -465,6 +465,15 @@ Public Class admin_powershellscripts_validation_testscript
     End Function
 
     Protected Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
+        If SecurityAdmin.QueryIfSecurityAdminRole("PS PowerShell Scripts") = False Then
+            Response.Redirect("/error/nonsecurityadmin.aspx", True)
+        End If
+
+        Dim dt As DataTable = Passwordstate.Script.QueryValidationScripts(Request.QueryString("ScriptID"), False, False, False)
+        If dt.Rows.Count = 0 OrElse dt.Rows(0)("Inbuilt").ToString() = "True" OrElse RestrictedFeatures.QueryRestrictedFeature("ScriptModifications") Then
+            Exit Sub
+        End If
+
         Passwordstate.Script.UpdatePasswordValidationScript(CInt(Request.QueryString("ScriptID")), ScriptName.Text, "", HiddenScript.InnerText, True)
 
         Dim Script As String = "CloseWindow('Reset Script Successfully Saved');"

@@ -8,7 +8,7 @@ Public Class PageJobsTests
         Me.Site = Site
         Site.Execute("INSERT OR REPLACE INTO ValidationScripts (ScriptID, ScriptName, Script, Inbuilt) VALUES " &
                      "(1, 'Check Title', 'function Test-Title { param($Title, $ServerName) ""$Title on $ServerName"" }" & vbLf & "Test-Title -Title ''[Title]'' -ServerName ''[GenericField2]''', 0), " &
-                     "(2, 'Built In', 'Write-Output ''[HostName]''', 1), (3, 'To Save', 'Write-Output 1', 0);")
+                     "(2, 'Built In', 'Write-Output ''[HostName]''', 1), (3, 'To Save', 'Write-Output 1', 0), (4, 'Kept', 'Write-Output 4', 0);")
     End Sub
 
     Private Function Open(ByVal ScriptID As Integer) As String
@@ -80,6 +80,22 @@ Public Class PageJobsTests
         Dim Page As String = Open(3)
         Assert.Equal("Saved Name", Site.Text(Page, "ScriptName"))
         Assert.Equal("Write-Output 'saved'", Site.Text(Page, "editor"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveChecksTheRoleTheInbuiltFlagAndTheRestrictionAgain()
+        ' Each page was opened while saving was allowed; the change comes before the postback.
+        Dim Changes As String() = {"DELETE FROM SecurityAdminRoles", "UPDATE ValidationScripts SET Inbuilt = 1 WHERE ScriptID = 4", "INSERT INTO RestrictedFeatures (FeatureName) VALUES ('ScriptModifications')"}
+        For Each Change As String In Changes
+            Dim Page As String = Open(4)
+            Site.Execute(Change)
+            Try
+                Assert.DoesNotContain("Successfully Saved", Site.PostBack(Page, 4, "SaveButton", "ScriptName", "Changed", "HiddenScript", "Write-Output 'changed'"))
+            Finally
+                Site.Execute("DELETE FROM RestrictedFeatures; DELETE FROM SecurityAdminRoles; INSERT INTO SecurityAdminRoles (UserName, RoleName) VALUES ('admin', 'PS PowerShell Scripts'); UPDATE ValidationScripts SET Inbuilt = 0 WHERE ScriptID = 4")
+            End Try
+            Assert.Equal("Write-Output 4", Site.Text(Open(4), "editor"))
+        Next
     End Sub
 
     <Fact>
