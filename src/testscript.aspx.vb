@@ -449,19 +449,18 @@ Public Class admin_powershellscripts_validation_testscript
         Hosts.Rows = Counter + 2
     End Sub
 
-    Function Get_Parameter_Field_Name_From_PowerShell_Script(ByVal Script As String, ByVal Paramater As String) As String
-        Dim Sctring1 As Int32 = InStr(Script, Paramater)
-        Dim Sctring2 As String = Left(Script, Sctring1)
-        Dim Sctring3 As Int32 = Sctring2.LastIndexOf("-"c)
+    Function Get_Parameter_Field_Name_From_PowerShell_Script(ByVal Script As String, ByVal Parameter As String) As String
+        Dim ParameterPosition As Int32 = InStr(Script, Parameter)
+        Dim ScriptUpToParameter As String = Left(Script, ParameterPosition)
+        Dim DashPosition As Int32 = ScriptUpToParameter.LastIndexOf("-"c)
 
         Dim TextAreaLabel As String = ""
-        If Sctring3 <> -1 Then
-            TextAreaLabel = Sctring2.Substring(Sctring3).Replace("-", "").Replace(" ", "")
+        If DashPosition <> -1 Then
+            TextAreaLabel = ScriptUpToParameter.Substring(DashPosition).Replace("-", "").Replace(" ", "")
         End If
 
         If TextAreaLabel = "" Then Return ""
-        Dim returnStr As String = System.Web.HttpUtility.HtmlEncode(TextAreaLabel & ":")
-        Return returnStr
+        Return System.Web.HttpUtility.HtmlEncode(TextAreaLabel & ":")
     End Function
 
     Protected Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
