@@ -133,8 +133,7 @@ Public Class admin_powershellscripts_validation_testscript
                 SaveButton.ToolTip = "A Restricted Feature setting is preventing access to this menu, which can be found on the Administration -> Feature Access screen."
                 SaveButton.CssClass = "stLink2_Disabled"
 
-                Dim Script As String = "DisableEditor('');"
-                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "DisableScript", Script.ToString(), True)
+                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "DisableScript", "DisableEditor('');", True)
             End If
 
             If Session("PassiveNode") = True Then
@@ -146,12 +145,9 @@ Public Class admin_powershellscripts_validation_testscript
     End Sub
 
     Sub PopulateFields()
-        Dim ScriptName As String = ""
-
-        Dim dt As New DataTable
-        dt = Script.QueryValidationScripts(Request.QueryString("ScriptID"), False, False, False)
+        Dim dt As DataTable = Script.QueryValidationScripts(Request.QueryString("ScriptID"), False, False, False)
         If dt.Rows.Count = 0 Then
-            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString()
+            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else
             For Each dr As DataRow In dt.Rows
@@ -475,8 +471,7 @@ Public Class admin_powershellscripts_validation_testscript
 
         Passwordstate.Script.UpdatePasswordValidationScript(CInt(Request.QueryString("ScriptID")), ScriptName.Text, "", HiddenScript.InnerText, True)
 
-        Dim Script As String = "CloseWindow('Reset Script Successfully Saved');"
-        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "OpenWindow", Script.ToString(), True)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "OpenWindow", "CloseWindow('Reset Script Successfully Saved');", True)
     End Sub
 
     Protected Sub RunScriptButton_Click(sender As Object, e As EventArgs) Handles RunScriptButton.Click
@@ -487,31 +482,28 @@ Public Class admin_powershellscripts_validation_testscript
         End If
 
         If ScriptName.Text = "Validate Password for Active Directory Account" Then
-            Dim ModifiedScript As String = HiddenScript.InnerText
-            ModifiedScript = ReplaceScriptVariables(ModifiedScript, "")
+            Dim ModifiedScript As String = ReplaceScriptVariables(HiddenScript.InnerText, "")
 
             Results.Text += "Executing for 'Active Directory Account' validation at " & Common.GetCurrentDateTime().ToString() & "." & vbCr
 
             Results.Text += RunPowerShellScript(ModifiedScript)
         Else
             If Hosts.Text <> "" Then
-                Dim Hosts As String() = Me.Hosts.Text.Split(New Char() {CChar(vbCr), CChar(vbLf)})
+                Dim Hosts As String() = Me.Hosts.Text.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
 
                 For Each Host As String In Hosts
 
                     If Host <> "" Then
-                        Dim ModifiedScript As String = HiddenScript.InnerText
-                        ModifiedScript = ReplaceScriptVariables(ModifiedScript, Host)
+                        Dim ModifiedScript As String = ReplaceScriptVariables(HiddenScript.InnerText, Host)
 
-                        Results.Text += "Executing for Host '" & Host.ToString() + "' at " & Common.GetCurrentDateTime().ToString() + "." & vbCr
+                        Results.Text += "Executing for Host '" & Host + "' at " & Common.GetCurrentDateTime().ToString() + "." & vbCr
 
                         Results.Text += RunPowerShellScript(ModifiedScript)
                     End If
 
                 Next
             Else
-                Dim ModifiedScript As String = HiddenScript.InnerText
-                ModifiedScript = ReplaceScriptVariables(ModifiedScript, "")
+                Dim ModifiedScript As String = ReplaceScriptVariables(HiddenScript.InnerText, "")
 
                 Results.Text += "Executing script at " & Common.GetCurrentDateTime().ToString() & "." & vbCr
 
@@ -519,15 +511,12 @@ Public Class admin_powershellscripts_validation_testscript
             End If
         End If
 
-        Dim Script As String = "hideLoadingImage();"
-        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "myJavaScript", Script.ToString(), True)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "myJavaScript", "hideLoadingImage();", True)
     End Sub
 
     Function RunPowerShellScript(ByVal scriptText As String) As String
         Dim sb As New System.Text.StringBuilder()
-        Dim RunScriptVar As Boolean = True
-
-        RunScriptVar = CheckForReservedWords(scriptText)
+        Dim RunScriptVar As Boolean = CheckForReservedWords(scriptText)
 
         Try
             If RunScriptVar Then
@@ -552,7 +541,7 @@ Public Class admin_powershellscripts_validation_testscript
                 sb.AppendLine("Failure: Reserved word detected - script execution not allowed." & vbCrLf)
             End If
         Catch ex As Exception
-            Return ex.Message.ToString
+            Return ex.Message
         End Try
 
         Return sb.ToString()
@@ -584,51 +573,51 @@ Public Class admin_powershellscripts_validation_testscript
         Dim PasswordStateBinFolder As String = Request.PhysicalApplicationPath() & "bin"
 
         ModifiedScript = Replace(ModifiedScript, "[HostName]", Common.EscapeSingleQuotes(HostName))
-        ModifiedScript = Replace(ModifiedScript, "[SQLInstanceName]", Common.EscapeSingleQuotes(InstanceName.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[ServiceName]", Common.EscapeSingleQuotes(ServiceName.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[DatabasePort]", Common.EscapeSingleQuotes(SQLPort.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[RemoteConnectionPort]", Common.EscapeSingleQuotes(Port.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[Title]", Common.EscapeSingleQuotes(Title.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[URL]", Common.EscapeSingleQuotes(URL.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[FQDN]", Common.EscapeSingleQuotes(FQDN.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[GenericField1]", Common.EscapeSingleQuotes(GenericField1.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[GenericField2]", Common.EscapeSingleQuotes(GenericField2.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[GenericField3]", Common.EscapeSingleQuotes(GenericField3.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[GenericField4]", Common.EscapeSingleQuotes(GenericField4.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[GenericField5]", Common.EscapeSingleQuotes(GenericField5.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[GenericField6]", Common.EscapeSingleQuotes(GenericField6.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[GenericField7]", Common.EscapeSingleQuotes(GenericField7.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[GenericField8]", Common.EscapeSingleQuotes(GenericField8.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[GenericField9]", Common.EscapeSingleQuotes(GenericField9.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[GenericField10]", Common.EscapeSingleQuotes(GenericField10.Text.ToString()))
+        ModifiedScript = Replace(ModifiedScript, "[SQLInstanceName]", Common.EscapeSingleQuotes(InstanceName.Text))
+        ModifiedScript = Replace(ModifiedScript, "[ServiceName]", Common.EscapeSingleQuotes(ServiceName.Text))
+        ModifiedScript = Replace(ModifiedScript, "[DatabasePort]", Common.EscapeSingleQuotes(SQLPort.Text))
+        ModifiedScript = Replace(ModifiedScript, "[RemoteConnectionPort]", Common.EscapeSingleQuotes(Port.Text))
+        ModifiedScript = Replace(ModifiedScript, "[Title]", Common.EscapeSingleQuotes(Title.Text))
+        ModifiedScript = Replace(ModifiedScript, "[URL]", Common.EscapeSingleQuotes(URL.Text))
+        ModifiedScript = Replace(ModifiedScript, "[FQDN]", Common.EscapeSingleQuotes(FQDN.Text))
+        ModifiedScript = Replace(ModifiedScript, "[GenericField1]", Common.EscapeSingleQuotes(GenericField1.Text))
+        ModifiedScript = Replace(ModifiedScript, "[GenericField2]", Common.EscapeSingleQuotes(GenericField2.Text))
+        ModifiedScript = Replace(ModifiedScript, "[GenericField3]", Common.EscapeSingleQuotes(GenericField3.Text))
+        ModifiedScript = Replace(ModifiedScript, "[GenericField4]", Common.EscapeSingleQuotes(GenericField4.Text))
+        ModifiedScript = Replace(ModifiedScript, "[GenericField5]", Common.EscapeSingleQuotes(GenericField5.Text))
+        ModifiedScript = Replace(ModifiedScript, "[GenericField6]", Common.EscapeSingleQuotes(GenericField6.Text))
+        ModifiedScript = Replace(ModifiedScript, "[GenericField7]", Common.EscapeSingleQuotes(GenericField7.Text))
+        ModifiedScript = Replace(ModifiedScript, "[GenericField8]", Common.EscapeSingleQuotes(GenericField8.Text))
+        ModifiedScript = Replace(ModifiedScript, "[GenericField9]", Common.EscapeSingleQuotes(GenericField9.Text))
+        ModifiedScript = Replace(ModifiedScript, "[GenericField10]", Common.EscapeSingleQuotes(GenericField10.Text))
 
         ' For Windows Services and IIS Application - specific variables
         If ServiceNameDiv.Visible Then
-            ModifiedScript = Replace(ModifiedScript, "[DependencyName]", Common.EscapeSingleQuotes(ServiceName.Text.ToString()))
+            ModifiedScript = Replace(ModifiedScript, "[DependencyName]", Common.EscapeSingleQuotes(ServiceName.Text))
         End If
 
         If ApplicationPoolNameDiv.Visible Then
-            ModifiedScript = Replace(ModifiedScript, "[DependencyName]", Common.EscapeSingleQuotes(ApplicationPoolName.Text.ToString()))
+            ModifiedScript = Replace(ModifiedScript, "[DependencyName]", Common.EscapeSingleQuotes(ApplicationPoolName.Text))
         End If
 
         If TaskNameDiv.Visible Then
-            ModifiedScript = Replace(ModifiedScript, "[DependencyName]", Common.EscapeSingleQuotes(TaskName.Text.ToString()))
+            ModifiedScript = Replace(ModifiedScript, "[DependencyName]", Common.EscapeSingleQuotes(TaskName.Text))
         End If
 
         If COMPlusNameDiv.Visible Then
-            ModifiedScript = Replace(ModifiedScript, "[DependencyName]", Common.EscapeSingleQuotes(COMPlusName.Text.ToString()))
+            ModifiedScript = Replace(ModifiedScript, "[DependencyName]", Common.EscapeSingleQuotes(COMPlusName.Text))
         End If
 
         ModifiedScript = Replace(ModifiedScript, "[PasswordstateBinFolderPath]", PasswordStateBinFolder)
         ModifiedScript = Replace(ModifiedScript, "[OperatingSystem]", Common.EscapeSingleQuotes(OperatingSystems.SelectedValue))
 
-        ModifiedScript = Replace(ModifiedScript, "[PrivilegedAccountUserName]", Common.EscapeSingleQuotes(PrivilegedAccountUserName.Text.ToString()))
-        ModifiedScript = Replace(ModifiedScript, "[PrivilegedAccountPassword]", Common.EscapeSingleQuotes(PrivilegedAccountPassword.Text.ToString()))
+        ModifiedScript = Replace(ModifiedScript, "[PrivilegedAccountUserName]", Common.EscapeSingleQuotes(PrivilegedAccountUserName.Text))
+        ModifiedScript = Replace(ModifiedScript, "[PrivilegedAccountPassword]", Common.EscapeSingleQuotes(PrivilegedAccountPassword.Text))
         ModifiedScript = Replace(ModifiedScript, "[KeyType]", Common.EscapeSingleQuotes(KeyType.SelectedValue))
         ModifiedScript = Replace(ModifiedScript, "[PrivilegedAccountPassPhrase]", Common.EscapeSingleQuotes(PassPhrase.Text))
         ModifiedScript = Replace(ModifiedScript, "[PrivilegedAccountPrivateKey]", Common.EscapeSingleQuotes(PrivateKey.Text))
 
-        ModifiedScript = Replace(ModifiedScript, "[UserName]", Common.EscapeSingleQuotes(Username.Text.ToString()))
+        ModifiedScript = Replace(ModifiedScript, "[UserName]", Common.EscapeSingleQuotes(Username.Text))
         ModifiedScript = Replace(ModifiedScript, "[CurrentPassword]", Common.EscapeSingleQuotes(CurrentPassword.Text))
 
         ModifiedScript = Replace(ModifiedScript, "[ChilkatLicenseKey]", "YOUR_CHILKAT_LICENSE_KEY")
